@@ -178,7 +178,7 @@ Public Class Elektronica
 
             ' Equals current times voltage drop. Example: 12.5 V supply, 6 V target and 0.02 A
             ' give 6.5 V, 325 Ohm and 0.13 W.
-            vermogen = (spanningsverschil / weerstand) * spanningsverschil
+            vermogen = ampereverschil * spanningsverschil
             lblBenP.Text = "Benodigd vermogen: " & CStr(vermogen) & " Watt"
 
         End If
