@@ -67,7 +67,7 @@ Public Class Elektronica
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Elektronica_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'De startwaarden
 
@@ -310,7 +310,7 @@ Public Class Elektronica
 
     End Sub
 
-    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuE12.Click
+    Private Sub MnuE12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MnuE12.Click
 
         'Maakt de optie onder E12 groep zichtbaar of onzichtbaar
         TabTbl.SelectedIndex = 3
