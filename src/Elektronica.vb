@@ -35,21 +35,19 @@ Public Class Elektronica
 
         'Berekent de waarden voor het verbruik van LED's
 
-        Dim aantalled As Object
         ' Every LED is taken as 2 V at 0.02 A.
         Dim voltled As Object = 2
         Dim ampled As Object = 0.02
-        aantalled = aantal
 
-        lblPara.Text = aantalled & " LED's in parallel"
-        lblSerie.Text = aantalled & " LED's in serie"
+        lblPara.Text = aantal & " LED's in parallel"
+        lblSerie.Text = aantal & " LED's in serie"
 
         ' In parallel the currents add and in series the voltages add. With 3 LEDs that is 0.06 A
         ' at 2 V, or 0.02 A at 6 V.
-        lblAmpLedPara.Text = aantalled * ampled & " Ampère"
+        lblAmpLedPara.Text = aantal * ampled & " Ampère"
         lblVoltLedPara.Text = voltled & " Volt"
         lblAmpLedSerie.Text = ampled & " Ampère"
-        lblVoltLedSerie.Text = aantalled * voltled & " Volt"
+        lblVoltLedSerie.Text = aantal * voltled & " Volt"
 
     End Sub
 
@@ -163,22 +161,20 @@ Public Class Elektronica
 
             'Declaraties
             Dim spanningsverschil As Double
-            Dim ampereverschil As Double
             Dim weerstand As Double
             Dim vermogen As Double
 
             spanningsverschil = voedingsspanning - gewenstespanning
-            ampereverschil = gewenstestroom
 
             ' Double division does not throw. Zero current gives an infinite or NaN resistance,
             ' which is shown as is.
-            weerstand = spanningsverschil / ampereverschil
+            weerstand = spanningsverschil / gewenstestroom
             lblBenR.Text = "Benodigde weerstand: " & CStr(weerstand) & " Ohm"
             benodigdeweerstand = weerstand
 
             ' Equals current times voltage drop. Example: 12.5 V supply, 6 V target and 0.02 A
             ' give 6.5 V, 325 Ohm and 0.13 W.
-            vermogen = ampereverschil * spanningsverschil
+            vermogen = gewenstestroom * spanningsverschil
             lblBenP.Text = "Benodigd vermogen: " & CStr(vermogen) & " Watt"
 
         End If
